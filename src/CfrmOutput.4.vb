@@ -8,7 +8,7 @@ Partial Friend Class CfrmOutput
 #Region "Windows Form Designer generated code "
 #End Region 
 	
-	Private Sub Frame7_MouseMove(ByRef Button As Short, ByRef Shift As Short, ByRef X As Single, ByRef Y As Single)
+	Private Sub Frame7_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Frame7.MouseMove
 		If Len(Label1.Text) Then Label1.Text = ""
 	End Sub
 	
