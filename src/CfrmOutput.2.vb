@@ -7,8 +7,8 @@ Partial Friend Class CfrmOutput
     ''' Copies the saved output selections into the dialog. Each checkbox is matched to an output
     ''' entry by exact equality of its caption with the entry's var, and sl = 1 marks that entry as
     ''' selected. The layered groups (Check1, Check3, Check10 and Check13) also show the entry's
-    ''' first and last layer, l1 and l2, in their paired text boxes. The other groups have only the
-    ''' checkbox.
+    ''' first and last layer, l1 and l2, in their paired text boxes, and chkParameters in its
+    ''' lblFirst and lblLast labels. The other groups have only the checkbox.
     ''' </summary>
     Public Sub ShowSingleOutputs()
         'Puts values in checkboxes with corresponding indexes
@@ -162,6 +162,23 @@ Partial Friend Class CfrmOutput
                         Me.Text5(Index).text = ""
                         Me.Text6(Index).Text = ""
                         Me.Check10(Index).CheckState = System.Windows.Forms.CheckState.Unchecked
+                    End If
+                End If
+            Next
+        Next
+
+        For Index = 0 To Me.chkParameters.Count - 1
+            Dim i As Integer
+            For i = 0 To 20
+                If Me.chkParameters(Index).Text = outpg2(i).var Then
+                    If outpg2(i).sl = 1 Then
+                        Me.chkParameters(Index).CheckState = System.Windows.Forms.CheckState.Checked
+                        Me.lblFirst(Index).Text = CStr(outpg2(i).l1)
+                        Me.lblLast(Index).Text = CStr(outpg2(i).l2)
+                    Else
+                        Me.lblFirst(Index).Text = ""
+                        Me.lblLast(Index).Text = ""
+                        Me.chkParameters(Index).CheckState = System.Windows.Forms.CheckState.Unchecked
                     End If
                 End If
             Next

@@ -18,6 +18,22 @@ Partial Class CfrmOutput
 	Public WithEvents _lblFirst_4 As System.Windows.Forms.Label
 	Public WithEvents _lblFirst_3 As System.Windows.Forms.Label
 	Public WithEvents _lblFirst_2 As System.Windows.Forms.Label
+	Public WithEvents _lblFirst_6 As System.Windows.Forms.Label
+	Public WithEvents _lblFirst_7 As System.Windows.Forms.Label
+	Public WithEvents _lblFirst_8 As System.Windows.Forms.Label
+	Public WithEvents _lblFirst_9 As System.Windows.Forms.Label
+	Public WithEvents _lblFirst_10 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_0 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_1 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_2 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_3 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_4 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_5 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_6 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_7 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_8 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_9 As System.Windows.Forms.Label
+	Public WithEvents _lblLast_10 As System.Windows.Forms.Label
 	Public WithEvents _SSTab1_TabPage4 As System.Windows.Forms.TabPage
 	Public WithEvents SSTab1 As System.Windows.Forms.TabControl
 	Public WithEvents Label8 As System.Windows.Forms.Label

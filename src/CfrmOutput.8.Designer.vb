@@ -276,6 +276,22 @@ Partial Class CfrmOutput
         _SSTab1_TabPage4.Controls.Add(_lblFirst_4)
         _SSTab1_TabPage4.Controls.Add(_lblFirst_3)
         _SSTab1_TabPage4.Controls.Add(_lblFirst_2)
+        _SSTab1_TabPage4.Controls.Add(_lblFirst_6)
+        _SSTab1_TabPage4.Controls.Add(_lblFirst_7)
+        _SSTab1_TabPage4.Controls.Add(_lblFirst_8)
+        _SSTab1_TabPage4.Controls.Add(_lblFirst_9)
+        _SSTab1_TabPage4.Controls.Add(_lblFirst_10)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_0)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_1)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_2)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_3)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_4)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_5)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_6)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_7)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_8)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_9)
+        _SSTab1_TabPage4.Controls.Add(_lblLast_10)
         _SSTab1_TabPage4.Location = New System.Drawing.Point(4, 18)
         _SSTab1_TabPage4.Name = "_SSTab1_TabPage4"
         _SSTab1_TabPage4.Size = New System.Drawing.Size(681, 315)
@@ -603,6 +619,184 @@ Partial Class CfrmOutput
         Me._lblFirst_2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._lblFirst_2.Size = New System.Drawing.Size(25, 17)
         Me._lblFirst_2.TabIndex = 183
+        Me._lblFirst_6.BackColor = System.Drawing.SystemColors.Window
+        Me._lblFirst_6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblFirst_6.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblFirst_6.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblFirst_6.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblFirst.SetIndex(Me._lblFirst_6, CType(6, Short))
+        Me._lblFirst_6.Location = New System.Drawing.Point(264, 64)
+        Me._lblFirst_6.Name = "_lblFirst_6"
+        Me._lblFirst_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblFirst_6.Size = New System.Drawing.Size(25, 17)
+        Me._lblFirst_6.TabIndex = 286
+        Me._lblFirst_7.BackColor = System.Drawing.SystemColors.Window
+        Me._lblFirst_7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblFirst_7.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblFirst_7.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblFirst_7.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblFirst.SetIndex(Me._lblFirst_7, CType(7, Short))
+        Me._lblFirst_7.Location = New System.Drawing.Point(264, 88)
+        Me._lblFirst_7.Name = "_lblFirst_7"
+        Me._lblFirst_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblFirst_7.Size = New System.Drawing.Size(25, 17)
+        Me._lblFirst_7.TabIndex = 287
+        Me._lblFirst_8.BackColor = System.Drawing.SystemColors.Window
+        Me._lblFirst_8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblFirst_8.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblFirst_8.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblFirst_8.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblFirst.SetIndex(Me._lblFirst_8, CType(8, Short))
+        Me._lblFirst_8.Location = New System.Drawing.Point(264, 89)
+        Me._lblFirst_8.Name = "_lblFirst_8"
+        Me._lblFirst_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblFirst_8.Size = New System.Drawing.Size(25, 17)
+        Me._lblFirst_8.TabIndex = 288
+        Me._lblFirst_8.Visible = False
+        Me._lblFirst_9.BackColor = System.Drawing.SystemColors.Window
+        Me._lblFirst_9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblFirst_9.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblFirst_9.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblFirst_9.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblFirst.SetIndex(Me._lblFirst_9, CType(9, Short))
+        Me._lblFirst_9.Location = New System.Drawing.Point(264, 136)
+        Me._lblFirst_9.Name = "_lblFirst_9"
+        Me._lblFirst_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblFirst_9.Size = New System.Drawing.Size(25, 17)
+        Me._lblFirst_9.TabIndex = 289
+        Me._lblFirst_10.BackColor = System.Drawing.SystemColors.Window
+        Me._lblFirst_10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblFirst_10.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblFirst_10.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblFirst_10.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblFirst.SetIndex(Me._lblFirst_10, CType(10, Short))
+        Me._lblFirst_10.Location = New System.Drawing.Point(264, 160)
+        Me._lblFirst_10.Name = "_lblFirst_10"
+        Me._lblFirst_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblFirst_10.Size = New System.Drawing.Size(25, 17)
+        Me._lblFirst_10.TabIndex = 290
+        Me._lblLast_0.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_0.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_0.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_0.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_0, CType(0, Short))
+        Me._lblLast_0.Location = New System.Drawing.Point(128, 64)
+        Me._lblLast_0.Name = "_lblLast_0"
+        Me._lblLast_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_0.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_0.TabIndex = 291
+        Me._lblLast_1.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_1.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_1, CType(1, Short))
+        Me._lblLast_1.Location = New System.Drawing.Point(128, 88)
+        Me._lblLast_1.Name = "_lblLast_1"
+        Me._lblLast_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_1.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_1.TabIndex = 292
+        Me._lblLast_2.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_2.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_2, CType(2, Short))
+        Me._lblLast_2.Location = New System.Drawing.Point(128, 112)
+        Me._lblLast_2.Name = "_lblLast_2"
+        Me._lblLast_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_2.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_2.TabIndex = 293
+        Me._lblLast_3.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_3.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_3.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_3.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_3, CType(3, Short))
+        Me._lblLast_3.Location = New System.Drawing.Point(128, 136)
+        Me._lblLast_3.Name = "_lblLast_3"
+        Me._lblLast_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_3.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_3.TabIndex = 294
+        Me._lblLast_4.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_4.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_4.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_4.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_4, CType(4, Short))
+        Me._lblLast_4.Location = New System.Drawing.Point(128, 160)
+        Me._lblLast_4.Name = "_lblLast_4"
+        Me._lblLast_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_4.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_4.TabIndex = 295
+        Me._lblLast_5.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_5.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_5.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_5.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_5, CType(5, Short))
+        Me._lblLast_5.Location = New System.Drawing.Point(128, 184)
+        Me._lblLast_5.Name = "_lblLast_5"
+        Me._lblLast_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_5.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_5.TabIndex = 296
+        Me._lblLast_6.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_6.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_6.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_6.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_6, CType(6, Short))
+        Me._lblLast_6.Location = New System.Drawing.Point(296, 64)
+        Me._lblLast_6.Name = "_lblLast_6"
+        Me._lblLast_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_6.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_6.TabIndex = 297
+        Me._lblLast_7.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_7.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_7.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_7.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_7, CType(7, Short))
+        Me._lblLast_7.Location = New System.Drawing.Point(296, 88)
+        Me._lblLast_7.Name = "_lblLast_7"
+        Me._lblLast_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_7.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_7.TabIndex = 298
+        Me._lblLast_8.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_8.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_8.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_8.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_8, CType(8, Short))
+        Me._lblLast_8.Location = New System.Drawing.Point(296, 89)
+        Me._lblLast_8.Name = "_lblLast_8"
+        Me._lblLast_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_8.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_8.TabIndex = 299
+        Me._lblLast_8.Visible = False
+        Me._lblLast_9.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_9.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_9.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_9.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_9, CType(9, Short))
+        Me._lblLast_9.Location = New System.Drawing.Point(296, 136)
+        Me._lblLast_9.Name = "_lblLast_9"
+        Me._lblLast_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_9.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_9.TabIndex = 300
+        Me._lblLast_10.BackColor = System.Drawing.SystemColors.Window
+        Me._lblLast_10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._lblLast_10.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lblLast_10.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lblLast_10.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblLast.SetIndex(Me._lblLast_10, CType(10, Short))
+        Me._lblLast_10.Location = New System.Drawing.Point(296, 160)
+        Me._lblLast_10.Name = "_lblLast_10"
+        Me._lblLast_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lblLast_10.Size = New System.Drawing.Size(25, 17)
+        Me._lblLast_10.TabIndex = 301
         Me.Label8.BackColor = System.Drawing.SystemColors.Control
         Me.Label8.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label8.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -22,7 +22,7 @@ Partial Friend Class CfrmOutput
 		ReDim LayOutputs(UBound(TmpOutputs, 1), UBound(TmpOutputs, 2))
 		' Starts at 1, so the first list box keeps its selection.
 		For horizon = 1 To lstOutputs.Count() - 1
-			lstOutputs.Item(horizon).SelectedIndex = 0
+			If lstOutputs.Item(horizon).Items.Count > 0 Then lstOutputs.Item(horizon).SelectedIndex = 0
 		Next horizon
 		' Both loops start at 1, so row 0 and column 0 of LayOutputs keep their default value.
 		For horizon = 1 To UBound(TmpOutputs, 1)

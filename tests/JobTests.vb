@@ -26,7 +26,9 @@ Public Class JobTests
 							   End Sub
 		timer.Start()
 
-		MACROStart.Main(New String() {SimWith()})
+		Dim sFile As String = SimWith()
+		File.WriteAllText(sFile, File.ReadAllText(sFile).Replace(vbLf & "Ap" & vbLf, vbLf & "A1" & vbLf))
+		MACROStart.Main(New String() {sFile})
 
 		Assert.Equal({"THETA", "THETI", "THETT", "CPSI", "WOUT", "EXCHANGE", "THETAMA", "WFLOWOUT", "DRAINFLO", "DRAINMI", "ZUPTAKE"}, lists(0))
 		Assert.Equal({"TEMP", "SOLMIC", "SOLMAC", "SFLOW", "SFLOWOUT", "CEXCH"}, lists(1))
@@ -35,7 +37,7 @@ Public Class JobTests
 		For Each layerList As String() In layerLists
 			Assert.Equal(Layers, layerList)
 		Next
-		Dim table As String = "Horizon" & vbTab & "Upper" & vbTab & "Lower" & vbCrLf & "Ap" & vbTab & "1" & vbTab & "4" & vbCrLf & "Bt" & vbTab & "5" & vbTab & "10" & vbCrLf
+		Dim table As String = "Horizon" & vbTab & "Upper" & vbTab & "Lower" & vbCrLf & "A1" & vbTab & "1" & vbTab & "4" & vbCrLf & "Bt" & vbTab & "5" & vbTab & "10" & vbCrLf
 		For Each txt As TextBox In {frm.txtHorisons1, frm.txtHorizons2, frm.txtHorizons3, frm.txtHorizons4}
 			Assert.Equal(table, txt.Text)
 		Next
@@ -51,10 +53,10 @@ Public Class JobTests
 		Dim ticked = From c In {frm.Check2, frm.Check4, frm.Check5, frm.Check6, frm.Check7, frm.Check8, frm.Check9, frm.Check11, frm.Check14}, i In Enumerable.Range(c.LBound, c.Count)
 					 Where c(i).Checked Select c(i).Text
 		Assert.Equal({"RAIN", "TFLOW", "ETA", "TSOUT"}, ticked.ToArray())
-		' Crop, tile drains and solute are on; irrigation and a perennial boundary are off.
+		' Crop, tile drains, solute and immobile water are on; irrigation and a perennial boundary off.
 		Assert.True(frm.Check6(0).Enabled And frm.Check4(0).Enabled And frm.Check7(0).Enabled And frm.Check3(1).Enabled)
-		Assert.True(frm.Check10(1).Enabled And frm.Check13(0).Enabled And frm.Check14(0).Enabled)
-		Assert.False(frm.Check8(0).Enabled Or frm.Check9(0).Enabled Or frm.Check1(8).Enabled = False)
+		Assert.True(frm.Check10(1).Enabled And frm.Check13(0).Enabled And frm.Check14(0).Enabled And frm.Check1(8).Enabled)
+		Assert.False(frm.Check8(0).Enabled Or frm.Check9(0).Enabled)
 		Assert.True(frm.SSTab1.TabPages(0).Enabled And frm.SSTab1.TabPages(4).Enabled)
 		Assert.Equal(0, frm.SSTab1.SelectedIndex)
 	End Sub
@@ -126,15 +128,15 @@ Public Class JobTests
 	End Sub
 
 	<Fact>
-	Sub MoreAndBack_ShowAndHideTheSoluteFrame()
+	Sub BackAndMore_HideAndShowTheSoluteFrame()
 		Dim frm As CfrmOutput = OpenDialog()
 		frm.Show()
 		frm.SSTab1.SelectedIndex = 3
 
-		ClickOn(frm.Command2)
-		Assert.True(frm.Frame7.Visible)
 		ClickOn(frm.Command3)
 		Assert.False(frm.Frame7.Visible)
+		ClickOn(frm.Command2)
+		Assert.True(frm.Frame7.Visible)
 		frm.Close()
 	End Sub
 
