@@ -336,11 +336,13 @@ Partial Friend Class CfrmOutput
     End Sub
 
     Private Sub Check3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check3.CheckStateChanged
-        ' Unlike Check1, this handler has no IsInitializing test and never fills in default
-        ' layers. Checking a box only moves focus to its first-layer box, and any other state
-        ' clears both boxes.
+        ' Unlike Check1, this handler has no IsInitializing test. Checking a box fills empty
+        ' boxes with layers 1 to Nlayer and moves focus to its first-layer box, and any other
+        ' state clears both boxes.
         Dim Index As Short = Check3.GetIndex(eventSender)
         If Me.Check3(Index).CheckState = 1 Then
+            If Len(Me.Text3(Index).Text) = 0 Then Me.Text3(Index).Text = 1
+            If Len(Me.Text4(Index).Text) = 0 Then Me.Text4(Index).Text = Nlayer
             If Me.Text3(Index).Visible Then Me.Text3(Index).Focus()
         Else
             Me.Text3(Index).Text = ""

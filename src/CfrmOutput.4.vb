@@ -19,6 +19,7 @@ Partial Friend Class CfrmOutput
 		Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 		Dim Index As Short = lstLayers.GetIndex(eventSender)
 		
+		Call SetSelectedLayers(Index)
 		Call SetSelectedLayersText(Index)
 	End Sub
 	

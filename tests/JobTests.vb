@@ -90,6 +90,7 @@ Public Class JobTests
 		frm.Show()
 		frm.SSTab1.SelectedIndex = 4
 		ClickOn(frm.Check3(0))
+		Assert.Equal({"1", "10"}, {frm.Text3(0).Text, frm.Text4(0).Text})
 		Raise(frm.Text3(0), "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
 		Assert.Same(frm._Text4_0, frm.ActiveControl)
 		frm.Close()
@@ -145,8 +146,11 @@ Public Class JobTests
 		Dim frm As CfrmOutput = OpenDialog()
 		frm.Show()
 		ClickOutput(frm, 0, "THETI")
+		' Layers picked after an output of another list was clicked are kept too.
+		ClickOutput(frm, 1, "SOLMIC")
 		frm.lstLayers(0).ClearSelected()
 		frm.lstLayers(0).SetSelected(1, True)
+		Raise(frm.lstLayers(0), "OnMouseUp", MouseAt(5, 5))
 		ClickOn(frm.Check5(3))
 		ClickOn(frm.Check1(2))
 
