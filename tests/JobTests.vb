@@ -148,9 +148,7 @@ Public Class JobTests
 		ClickOutput(frm, 0, "THETI")
 		' Layers picked after an output of another list was clicked are kept too.
 		ClickOutput(frm, 1, "SOLMIC")
-		frm.lstLayers(0).ClearSelected()
-		frm.lstLayers(0).SetSelected(1, True)
-		Raise(frm.lstLayers(0), "OnMouseUp", MouseAt(5, 5))
+		PickLayers(frm, 1)
 		ClickOn(frm.Check5(3))
 		ClickOn(frm.Check1(2))
 

@@ -54,15 +54,6 @@ Public Class RuleTests
 		Assert.Equal("Selected depths for THETI: 70.00-80.00cm", frm.lblSelectedLayers(0).Text)
 	End Sub
 
-	' Picks layers in the first layer list as the mouse does.
-	Private Sub PickLayers(ByVal frm As CfrmOutput, ByVal ParamArray indices() As Integer)
-		frm.lstLayers(0).ClearSelected()
-		For Each i As Integer In indices
-			frm.lstLayers(0).SetSelected(i, True)
-		Next
-		Raise(frm.lstLayers(0), "OnMouseUp", MouseAt(5, 5))
-	End Sub
-
 	<Fact>
 	Sub Parameters_TickShowsTheLayerRangeAndOKStoresIt()
 		Dim sFile As String = SimWith()

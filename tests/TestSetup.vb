@@ -59,6 +59,15 @@ Module TestSetup
 		frm.lstOutputs_SelectedIndexChanged(lst, EventArgs.Empty)
 	End Sub
 
+	' Picks layers in the first layer list as the mouse does.
+	Sub PickLayers(ByVal frm As CfrmOutput, ByVal ParamArray indices() As Integer)
+		frm.lstLayers(0).ClearSelected()
+		For Each i As Integer In indices
+			frm.lstLayers(0).SetSelected(i, True)
+		Next
+		Raise(frm.lstLayers(0), "OnMouseUp", MouseAt(5, 5))
+	End Sub
+
 	Function Items(ByVal lst As ListBox) As String()
 		Return lst.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
 	End Function
