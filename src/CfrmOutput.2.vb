@@ -284,10 +284,6 @@ Partial Friend Class CfrmOutput
     Private Sub Check11_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check11.MouseMove
         ' Hovering shows the help for the box under the pointer in Label1, the same text as
         ' ticking it.
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check11.GetIndex(eventSender)
         Call HELP_Output(Check11(Index).Text, Label1)
     End Sub
@@ -318,19 +314,11 @@ Partial Friend Class CfrmOutput
     End Sub
 
     Private Sub Check14_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check14.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check14.GetIndex(eventSender)
         Call HELP_Output(Check14(Index).Text, Label1)
     End Sub
 
     Private Sub Check2_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check2.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check2.GetIndex(eventSender)
         Call HELP_Output(Check2(Index).Text, Label1)
     End Sub
@@ -352,10 +340,6 @@ Partial Friend Class CfrmOutput
 
 
     Private Sub Check4_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check4.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check4.GetIndex(eventSender)
         Call HELP_Output(Check4(Index).Text, Label1)
     End Sub
@@ -366,10 +350,6 @@ Partial Friend Class CfrmOutput
     End Sub
 
     Private Sub Check5_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check5.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check5.GetIndex(eventSender)
         Call HELP_Output(Check5(Index).Text, Label1)
     End Sub
@@ -380,10 +360,6 @@ Partial Friend Class CfrmOutput
     End Sub
 
     Private Sub Check6_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check6.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check6.GetIndex(eventSender)
         Call HELP_Output(Check6(Index).Text, Label1)
     End Sub
@@ -394,10 +370,6 @@ Partial Friend Class CfrmOutput
     End Sub
 
     Private Sub Check7_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check7.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check7.GetIndex(eventSender)
         Call HELP_Output(Check7(Index).Text, Label1)
     End Sub
@@ -408,10 +380,6 @@ Partial Friend Class CfrmOutput
     End Sub
 
     Private Sub Check8_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check8.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check8.GetIndex(eventSender)
         Call HELP_Output(Check8(Index).Text, Label1)
     End Sub
@@ -422,10 +390,6 @@ Partial Friend Class CfrmOutput
     End Sub
 
     Private Sub Check9_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Check9.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Check9.GetIndex(eventSender)
         Call HELP_Output(Check9(Index).Text, Label1)
     End Sub
@@ -451,8 +415,6 @@ Partial Friend Class CfrmOutput
 
     Private Sub cmdSelectAllSolute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSelectAllSolute.Click
         Dim Index As Short = cmdSelectAllSolute.GetIndex(eventSender)
-        Dim Cont As Short
-        Dim Part As Short
         Dim I As Short
         Dim value As Short
 
@@ -475,8 +437,6 @@ Partial Friend Class CfrmOutput
 
     Private Sub cmdSelectAllWater_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSelectAllWater.Click
         Dim Index As Short = cmdSelectAllWater.GetIndex(eventSender)
-        Dim Cont As Short
-        Dim Part As Short
         Dim I As Short
         Dim value As Short
 

@@ -13,10 +13,6 @@ Partial Friend Class CfrmOutput
 	End Sub
 	
 	Private Sub lstLayers_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lstLayers.MouseUp
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-		Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 		Dim Index As Short = lstLayers.GetIndex(eventSender)
 		
 		Call SetSelectedLayers(Index)
@@ -181,10 +177,6 @@ Partial Friend Class CfrmOutput
 	End Function
 	
 	Private Sub SSTab1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles SSTab1.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-		Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 		' Moving over the tab clears the help text shown in Label1.
 		If Label1.Text <> "" Then Label1.Text = ""
 	End Sub

@@ -135,11 +135,6 @@ Partial Friend Class CfrmOutput
 	Friend WithEvents txtHorizons2 As System.Windows.Forms.TextBox
 	Friend WithEvents txtHorizons3 As System.Windows.Forms.TextBox
 	Friend WithEvents txtHorizons4 As System.Windows.Forms.TextBox
-	''' <summary>
-	''' A Short only holds values from -32768 to 32767, and going past that range throws an
-	''' OverflowException.
-	''' </summary>
-	Dim test As Short
 	Dim lbl As Label
 	''' <summary>
 	''' These flags start as False when the form is created, and nothing in these declarations sets
@@ -169,9 +164,5 @@ Partial Friend Class CfrmOutput
 	''' throws a NullReferenceException.
 	''' </summary>
 	Dim frmMain As CfrmMain
-	''' <summary>
-	''' m_LastIndex starts at 0, which is the same value as a real first index in a zero-based list.
-	''' </summary>
-	Private m_LastIndex As Integer
 
 End Class

@@ -5,17 +5,6 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
 
     Public Module VB6
 
-        ' A twip is 1/1440 inch; the screen has 96 pixels an inch.
-        Private Const TwipsPerPixel As Double = 1440 / 96
-
-        Public Function PixelsToTwipsX(ByVal X As Double) As Double
-            Return X * TwipsPerPixel
-        End Function
-
-        Public Function PixelsToTwipsY(ByVal Y As Double) As Double
-            Return Y * TwipsPerPixel
-        End Function
-
         ' As in VB6, a numeric string is formatted as the number it holds.
         Public Function Format(ByVal Expression As Object, Optional ByVal Style As String = "") As String
             If TypeOf Expression Is String AndAlso IsNumeric(Expression) Then Expression = CDbl(Expression)
