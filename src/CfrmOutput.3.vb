@@ -16,7 +16,7 @@ Partial Friend Class CfrmOutput
 		SaveOutputs()
 		
 		If Not m_bSelection Then
-			MsgBox_Renamed("Select at least one output", 48, "Select output")
+			MsgBox("Select at least one output", MsgBoxStyle.Exclamation, "Select output")
 		Else
 			Me.Hide()
 		End If

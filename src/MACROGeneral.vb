@@ -24,8 +24,4 @@ Module MACROGeneral
 			lbl.Text = ""
 		End If
 	End Sub
-
-	Public Function MsgBox_Renamed(ByVal Prompt As Object, Optional ByVal Buttons As MsgBoxStyle = MsgBoxStyle.OkOnly, Optional ByVal Title As Object = Nothing) As MsgBoxResult
-		Return MsgBox(Prompt, Buttons, Title)
-	End Function
 End Module
