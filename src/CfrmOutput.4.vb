@@ -130,49 +130,49 @@ Partial Friend Class CfrmOutput
 	End Sub
 	
 	Private Sub SetSelectedLayers(ByRef index As Short)
-		Dim i, index2 As Short
+		Dim i, variableIndex As Short
 		
 		' No variable has been chosen in this list yet, so there is nothing to save.
 		If CurVar(index) = "" Then Exit Sub
 		
-		index2 = FindIndex(CurVar(index))
+		variableIndex = FindIndex(CurVar(index))
 		
 		' Every layer column is zeroed first, so flags beyond the count in Label8 never survive.
 		For i = 5 To UBound(TmpOutputs, 2)
-			TmpOutputs(index2, i) = 0
+			TmpOutputs(variableIndex, i) = 0
 		Next i
 		
 		' Label8 must hold a whole number no larger than the layer list length, or CInt or
 		' GetSelected throws.
 		For i = 1 To CInt(Label8.Text)
 			If lstLayers.Item(index).GetSelected(i - 1) Then
-				TmpOutputs(index2, i + 4) = 1
+				TmpOutputs(variableIndex, i + 4) = 1
 			Else
-				TmpOutputs(index2, i + 4) = 0
+				TmpOutputs(variableIndex, i + 4) = 0
 			End If
 		Next i
 	End Sub
 	
-	Private Sub ClearSelection(ByRef str_Renamed As String, ByRef index As Object)
-		Dim i, index2 As Short
-		index2 = FindIndex(str_Renamed)
+	Private Sub ClearSelection(ByRef variableName As String, ByRef index As Object)
+		Dim i, variableIndex As Short
+		variableIndex = FindIndex(variableName)
 		
 		' State 0 marks the variable unselected, and its layer flags are cleared with it.
-		TmpOutputs(index2, 3) = 0
+		TmpOutputs(variableIndex, 3) = 0
 		For i = 1 To CInt(Label8.Text)
-			TmpOutputs(index2, i + 4) = 0
+			TmpOutputs(variableIndex, i + 4) = 0
 			lstLayers.Item(index).SetSelected(i - 1, False)
 		Next i
 		lblSelectedLayers.Item(index).Text = ""
 	End Sub
 	
-	Private Function FindIndex(ByRef str_Renamed As String) As Short
+	Private Function FindIndex(ByRef variableName As String) As Short
 		Dim i As Short
 		For i = 1 To UBound(LayOutputs, 1) Step 1
 			' When no row matches, the last row searched is returned, not a failure value. With no
 			' rows the result is 0.
 			FindIndex = i
-			If TmpOutputs(i, 1) = str_Renamed Then Exit For
+			If TmpOutputs(i, 1) = variableName Then Exit For
 		Next i
 	End Function
 	
