@@ -577,17 +577,17 @@ Partial Friend Class CfrmOutput
 
   Private Sub SetupHorizonsGrid()
     ' Setup the appropriate horizon depths on the outputs form
-    SetHorisonDepths(Me.txtHorisons1)
-    SetHorisonDepths(Me.txtHorizons2)
-    SetHorisonDepths(Me.txtHorizons3)
-    SetHorisonDepths(Me.txtHorizons4)
+    SetHorizonDepths(Me.txtHorizons1)
+    SetHorizonDepths(Me.txtHorizons2)
+    SetHorizonDepths(Me.txtHorizons3)
+    SetHorizonDepths(Me.txtHorizons4)
   End Sub
 
   ''' <summary>
   ''' Writes one line per horizon with its first and last layer. Layers are numbered from 1 without
   ''' gaps. For example, N_Layer = {3, 5} gives horizon 1 as layers 1–3 and horizon 2 as layers 4–8.
   ''' </summary>
-  Private Sub SetHorisonDepths(ByRef txtbox As System.Windows.Forms.TextBox)
+  Private Sub SetHorizonDepths(ByRef txtbox As System.Windows.Forms.TextBox)
     'Set the horizon depths for the output screens
     Dim i As Integer
     Dim z1 As Integer

@@ -7,7 +7,7 @@ Partial Class CfrmOutput
 		Me.Command1 = New System.Windows.Forms.Button
 		Me.SSTab1 = New System.Windows.Forms.TabControl
 		Me._SSTab1_TabPage0 = New System.Windows.Forms.TabPage
-		Me.txtHorisons1 = New System.Windows.Forms.TextBox
+		Me.txtHorizons1 = New System.Windows.Forms.TextBox
 		Me._lstLayers_0 = New System.Windows.Forms.ListBox
 		Me._lstOutputs_0 = New System.Windows.Forms.CheckedListBox
 		Me._Text4_3 = New System.Windows.Forms.TextBox
@@ -413,7 +413,7 @@ Partial Class CfrmOutput
 		'
 		'_SSTab1_TabPage0
 		'
-		Me._SSTab1_TabPage0.Controls.Add(Me.txtHorisons1)
+		Me._SSTab1_TabPage0.Controls.Add(Me.txtHorizons1)
 		Me._SSTab1_TabPage0.Controls.Add(Me._lstLayers_0)
 		Me._SSTab1_TabPage0.Controls.Add(Me._lstOutputs_0)
 		Me._SSTab1_TabPage0.Controls.Add(Me._Text4_3)
@@ -462,16 +462,16 @@ Partial Class CfrmOutput
 		Me._SSTab1_TabPage0.TabIndex = 0
 		Me._SSTab1_TabPage0.Text = "Misc. (water) "
 		'
-		'txtHorisons1
+		'txtHorizons1
 		'
-		Me.txtHorisons1.BackColor = System.Drawing.SystemColors.Window
-		Me.txtHorisons1.Location = New System.Drawing.Point(256, 77)
-		Me.txtHorisons1.Multiline = True
-		Me.txtHorisons1.Name = "txtHorisons1"
-		Me.txtHorisons1.ReadOnly = True
-		Me.txtHorisons1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-		Me.txtHorisons1.Size = New System.Drawing.Size(182, 111)
-		Me.txtHorisons1.TabIndex = 283
+		Me.txtHorizons1.BackColor = System.Drawing.SystemColors.Window
+		Me.txtHorizons1.Location = New System.Drawing.Point(256, 77)
+		Me.txtHorizons1.Multiline = True
+		Me.txtHorizons1.Name = "txtHorizons1"
+		Me.txtHorizons1.ReadOnly = True
+		Me.txtHorizons1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+		Me.txtHorizons1.Size = New System.Drawing.Size(182, 111)
+		Me.txtHorizons1.TabIndex = 283
 		'
 		'_lstLayers_0
 		'

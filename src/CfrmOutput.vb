@@ -131,7 +131,7 @@ Partial Friend Class CfrmOutput
 	''' missing.
 	''' </summary>
 	Friend WithEvents _Check6_1 As System.Windows.Forms.CheckBox
-	Friend WithEvents txtHorisons1 As System.Windows.Forms.TextBox
+	Friend WithEvents txtHorizons1 As System.Windows.Forms.TextBox
 	Friend WithEvents txtHorizons2 As System.Windows.Forms.TextBox
 	Friend WithEvents txtHorizons3 As System.Windows.Forms.TextBox
 	Friend WithEvents txtHorizons4 As System.Windows.Forms.TextBox

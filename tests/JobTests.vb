@@ -38,7 +38,7 @@ Public Class JobTests
 			Assert.Equal(Layers, layerList)
 		Next
 		Dim table As String = "Horizon" & vbTab & "Upper" & vbTab & "Lower" & vbCrLf & "A1" & vbTab & "1" & vbTab & "4" & vbCrLf & "Bt" & vbTab & "5" & vbTab & "10" & vbCrLf
-		For Each txt As TextBox In {frm.txtHorisons1, frm.txtHorizons2, frm.txtHorizons3, frm.txtHorizons4}
+		For Each txt As TextBox In {frm.txtHorizons1, frm.txtHorizons2, frm.txtHorizons3, frm.txtHorizons4}
 			Assert.Equal(table, txt.Text)
 		Next
 	End Sub
