@@ -238,9 +238,9 @@ Partial Friend Class CfrmOutput
         ' untouched.
         If Not IsInitializing Then
             Index = Check1.GetIndex(eventSender)
-            ' CheckState 1 is Checked. An Indeterminate box (2) falls to the Else branch and loses
-            ' its range, just like an unchecked one.
-            If Check1(Index).CheckState = 1 Then
+            ' An Indeterminate box falls to the Else branch and loses its range, just like an
+            ' unchecked one.
+            If Check1(Index).CheckState = CheckState.Checked Then
                 ' Only empty boxes get defaults, so a range already typed or loaded survives
                 ' re-checking. The default range, 1 to Nlayer, covers every layer. The numbers
                 ' become text by implicit conversion.
@@ -259,9 +259,9 @@ Partial Friend Class CfrmOutput
         Dim Index As Short
         If Not IsInitializing Then
             Index = Check10.GetIndex(eventSender)
-            ' Same rule as Check1: CheckState 1 is Checked, empty boxes default to layers 1 to
-            ' Nlayer, and any other state clears the range.
-            If Me.Check10(Index).CheckState = 1 Then
+            ' Same rule as Check1: empty boxes default to layers 1 to Nlayer, and any other state
+            ' clears the range.
+            If Me.Check10(Index).CheckState = CheckState.Checked Then
                 If Len(Text5(Index).text) = 0 Then Text5(Index).text = 1
                 If Len(Text6(Index).text) = 0 Then Text6(Index).text = Nlayer
                 If Me.Text5(Index).Visible Then Me.Text5(Index).Focus()
@@ -294,7 +294,7 @@ Partial Friend Class CfrmOutput
         If Not IsInitializing Then
             Index = Check13.GetIndex(eventSender)
             ' Same rule as Check1 for the Text9 and Text10 layer range.
-            If Me.Check13(Index).CheckState = 1 Then
+            If Me.Check13(Index).CheckState = CheckState.Checked Then
                 If Len(Text9(Index).text) = 0 Then Text9(Index).text = 1
                 If Len(Text10(Index).text) = 0 Then Text10(Index).text = Nlayer
                 If Me.Text9(Index).Visible Then Me.Text9(Index).Focus()
@@ -328,7 +328,7 @@ Partial Friend Class CfrmOutput
         ' boxes with layers 1 to Nlayer and moves focus to its first-layer box, and any other
         ' state clears both boxes.
         Dim Index As Short = Check3.GetIndex(eventSender)
-        If Me.Check3(Index).CheckState = 1 Then
+        If Me.Check3(Index).CheckState = CheckState.Checked Then
             If Len(Me.Text3(Index).Text) = 0 Then Me.Text3(Index).Text = 1
             If Len(Me.Text4(Index).Text) = 0 Then Me.Text4(Index).Text = Nlayer
             If Me.Text3(Index).Visible Then Me.Text3(Index).Focus()
@@ -398,7 +398,7 @@ Partial Friend Class CfrmOutput
         Dim Index As Short = chkParameters.GetIndex(eventSender)
         ' This handler has no IsInitializing test. Checked fills an empty lblFirst with 1 and an
         ' empty lblLast with Nlayer, and any other state clears both.
-        If chkParameters(Index).CheckState = 1 Then
+        If chkParameters(Index).CheckState = CheckState.Checked Then
             If Len(lblFirst(Index).Text) = 0 Then lblFirst(Index).Text = 1
             If Len(lblLast(Index).Text) = 0 Then lblLast(Index).Text = Nlayer
         Else
@@ -416,11 +416,10 @@ Partial Friend Class CfrmOutput
     Private Sub cmdSelectAllSolute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSelectAllSolute.Click
         Dim Index As Short = cmdSelectAllSolute.GetIndex(eventSender)
         Dim I As Short
-        Dim value As Short
+        Dim value As CheckState
 
-        ' Button 0 selects all, and any other index clears all. The values 1 and 0 map to
-        ' CheckState Checked and Unchecked.
-        If Index = 0 Then value = 1 Else value = 0
+        ' Button 0 selects all, and any other index clears all.
+        If Index = 0 Then value = CheckState.Checked Else value = CheckState.Unchecked
 
         For I = Check14.LBound To Check14.UBound
             ' Disabled boxes keep their state. Each change raises the box's CheckStateChanged
@@ -438,10 +437,10 @@ Partial Friend Class CfrmOutput
     Private Sub cmdSelectAllWater_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSelectAllWater.Click
         Dim Index As Short = cmdSelectAllWater.GetIndex(eventSender)
         Dim I As Short
-        Dim value As Short
+        Dim value As CheckState
 
         ' Button 0 selects all, and any other index clears all. Disabled boxes keep their state.
-        If Index = 0 Then value = 1 Else value = 0
+        If Index = 0 Then value = CheckState.Checked Else value = CheckState.Unchecked
 
         For I = Check4.LBound To Check4.UBound
             If Check4(I).Enabled Then Check4(I).CheckState = value

@@ -259,12 +259,12 @@ Partial Friend Class CfrmOutput
       Text6.Item(0).Enabled = True
 
       If sw_solute <= 1 Then
-        LayOutputs(FindIndex("SOLMIC"), 4) = 0
-        LayOutputs(FindIndex("SOLMAC"), 4) = 0
-        LayOutputs(FindIndex("SFLOW"), 4) = 0
-        LayOutputs(FindIndex("SFLOWOUT"), 4) = 0
-        LayOutputs(FindIndex("SAMS"), 4) = 0
-        LayOutputs(FindIndex("CEXCH"), 4) = 0
+        LayOutputs(FindIndex("SOLMIC"), 4) = MACROConstants.OutputState.Disabled
+        LayOutputs(FindIndex("SOLMAC"), 4) = MACROConstants.OutputState.Disabled
+        LayOutputs(FindIndex("SFLOW"), 4) = MACROConstants.OutputState.Disabled
+        LayOutputs(FindIndex("SFLOWOUT"), 4) = MACROConstants.OutputState.Disabled
+        LayOutputs(FindIndex("SAMS"), 4) = MACROConstants.OutputState.Disabled
+        LayOutputs(FindIndex("CEXCH"), 4) = MACROConstants.OutputState.Disabled
       End If
 
       ' Check 10: solute movement, sorption categories
@@ -320,8 +320,8 @@ Partial Friend Class CfrmOutput
           Text6.Item(7 + i).Enabled = True
         Next i
       Else
-        LayOutputs(FindIndex("DEGMIC"), 4) = 0
-        LayOutputs(FindIndex("DEGMAC"), 4) = 0
+        LayOutputs(FindIndex("DEGMIC"), 4) = MACROConstants.OutputState.Disabled
+        LayOutputs(FindIndex("DEGMAC"), 4) = MACROConstants.OutputState.Disabled
       End If
     End If
 
@@ -346,17 +346,17 @@ Partial Friend Class CfrmOutput
     End If
 
     If Not sw_tiledrain = MACROConstants.Switch.BareSoil Then
-      LayOutputs(FindIndex("DRAINFLO"), 4) = 0
+      LayOutputs(FindIndex("DRAINFLO"), 4) = MACROConstants.OutputState.Disabled
       ' Total drain flow
-      LayOutputs(FindIndex("DRAINMI"), 4) = 0
+      LayOutputs(FindIndex("DRAINMI"), 4) = MACROConstants.OutputState.Disabled
       ' Total immobile solute drain flux
-      LayOutputs(FindIndex("SFDMI"), 4) = 0
+      LayOutputs(FindIndex("SFDMI"), 4) = MACROConstants.OutputState.Disabled
       ' Cumulative immobile solute drain outflow
-      LayOutputs(FindIndex("SFDMA"), 4) = 0
+      LayOutputs(FindIndex("SFDMA"), 4) = MACROConstants.OutputState.Disabled
       ' Cumulative immobile solute drain outflow
-      LayOutputs(FindIndex("SFSDMI"), 4) = 0
+      LayOutputs(FindIndex("SFSDMI"), 4) = MACROConstants.OutputState.Disabled
       ' Cumulative immobile solute drain outflow
-      LayOutputs(FindIndex("SFSDMA"), 4) = 0
+      LayOutputs(FindIndex("SFSDMA"), 4) = MACROConstants.OutputState.Disabled
       ' Cumulative immobile solute drain outflow
     Else
       LayOutputs(FindIndex("DRAINFLO"), 4) = MACROConstants.OutputState.Enabled
@@ -384,7 +384,7 @@ Partial Friend Class CfrmOutput
     End If
 
     If sw_crop <= 1 Then ' No crop
-      LayOutputs(FindIndex("ZUPTAKE"), 4) = 0
+      LayOutputs(FindIndex("ZUPTAKE"), 4) = MACROConstants.OutputState.Disabled
     End If
 
 
@@ -403,39 +403,39 @@ Partial Friend Class CfrmOutput
     ' Surface and top layer conc
     If sw_solute > 0 Then
       If sw_kinetic = MACROConstants.Switch.NoMetabolite Then
-        LayOutputs(FindIndex("ADMI_KIN"), 4) = 0
+        LayOutputs(FindIndex("ADMI_KIN"), 4) = MACROConstants.OutputState.Disabled
         ' Kinetic sorption input data
       Else
-        LayOutputs(FindIndex("ADMI_KIN"), 4) = -1
+        LayOutputs(FindIndex("ADMI_KIN"), 4) = MACROConstants.OutputState.Enabled
         ' Kinetic sorption input data
       End If
     End If
 
     If Not sw_solute = MACROConstants.Switch.Annual Then
-      LayOutputs(FindIndex("ADMI"), 4) = 0
+      LayOutputs(FindIndex("ADMI"), 4) = MACROConstants.OutputState.Disabled
       ' Cumulative input flux of immobile in soil
-      LayOutputs(FindIndex("ADMA"), 4) = 0
+      LayOutputs(FindIndex("ADMA"), 4) = MACROConstants.OutputState.Disabled
       ' Accumulated amount of immobile in soil
-      LayOutputs(FindIndex("PAMT"), 4) = 0
+      LayOutputs(FindIndex("PAMT"), 4) = MACROConstants.OutputState.Disabled
       ' Plant uptake of solute
-      LayOutputs(FindIndex("CAMT"), 4) = 0
+      LayOutputs(FindIndex("CAMT"), 4) = MACROConstants.OutputState.Disabled
       ' Total amount of solute in soil
-      LayOutputs(FindIndex("COLCMI"), 4) = 0
+      LayOutputs(FindIndex("COLCMI"), 4) = MACROConstants.OutputState.Disabled
       ' Amount of immobile in colloid
-      LayOutputs(FindIndex("COLCMA"), 4) = 0
+      LayOutputs(FindIndex("COLCMA"), 4) = MACROConstants.OutputState.Disabled
       ' Amount of activities in colloid
     End If
     If sw_solute <= 1 Then
-      LayOutputs(FindIndex("PAM"), 4) = 0
+      LayOutputs(FindIndex("PAM"), 4) = MACROConstants.OutputState.Disabled
       ' Plant uptake of solute
-      LayOutputs(FindIndex("CAM"), 4) = 0
+      LayOutputs(FindIndex("CAM"), 4) = MACROConstants.OutputState.Disabled
       ' Amount of soil solute
-      LayOutputs(FindIndex("PCAA"), 4) = 0
+      LayOutputs(FindIndex("PCAA"), 4) = MACROConstants.OutputState.Disabled
       ' Amount of activities
     End If
 
     If sw_solute > 1 And sw_crop <= 1 Then
-      LayOutputs(FindIndex("SAMS"), 4) = 0
+      LayOutputs(FindIndex("SAMS"), 4) = MACROConstants.OutputState.Disabled
     End If
 
     If sw_solute > 1 Then
@@ -517,17 +517,17 @@ Partial Friend Class CfrmOutput
 
     ' Turn these parameters off to stop the runmacro.OGG file from trying to interpolate these (they are a fixed concentration))
 
-    LayOutputs(FindIndex("ZAM"), 4) = 0
-    LayOutputs(FindIndex("COLCMI"), 4) = 0
-    LayOutputs(FindIndex("COLCMA"), 4) = 0
-    LayOutputs(FindIndex("THETAM"), 4) = 0
-    LayOutputs(FindIndex("SOLIMOB"), 4) = 0
+    LayOutputs(FindIndex("ZAM"), 4) = MACROConstants.OutputState.Disabled
+    LayOutputs(FindIndex("COLCMI"), 4) = MACROConstants.OutputState.Disabled
+    LayOutputs(FindIndex("COLCMA"), 4) = MACROConstants.OutputState.Disabled
+    LayOutputs(FindIndex("THETAM"), 4) = MACROConstants.OutputState.Disabled
+    LayOutputs(FindIndex("SOLIMOB"), 4) = MACROConstants.OutputState.Disabled
 
     If sw_management = MACROConstants.Switch.NoMetabolite Then
       SSTab1.TabPages.Item(4).Enabled = False
     Else
       SSTab1.TabPages.Item(4).Enabled = True
-      LayOutputs(FindIndex("TSEXT"), 4) = 0
+      LayOutputs(FindIndex("TSEXT"), 4) = MACROConstants.OutputState.Disabled
     End If
 
     ' The lists are rebuilt because column 4 has changed since the first fill. Without this step,

@@ -30,7 +30,7 @@ Partial Friend Class CfrmOutput
 				LayOutputs(i, j) = TmpOutputs(i, j)
 				' Compared as strings, so a cell holding the number 1 or the text "1" counts.
 				' Here any such cell counts, whether or not its output is enabled.
-				If CStr(LayOutputs(i, j)) = CStr(1) Then m_bSelection = True
+				If CStr(LayOutputs(i, j)) = "1" Then m_bSelection = True
 			Next j
 		Next i
 	End Sub
